@@ -1,0 +1,525 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Members take 0 to 3 in declared order, which must match the OLECMDEXECOPT values, so do not
+    ''' reorder them.
+    ''' </summary>
+    Private Enum ExecOpt
+        OLECMDEXECOPT_DODEFAULT
+        OLECMDEXECOPT_PROMPTUSER
+        OLECMDEXECOPT_DONTPROMPTUSER
+        OLECMDEXECOPT_SHOWHELP
+    End Enum
+
+    Private Enum Exec
+        ''' <summary>
+        ''' Pinned to the OLECMDID value because this is the enum's only member.
+        ''' </summary>
+        OLECMDID_OPTICAL_ZOOM = 63
+    End Enum
+
+    ''' <summary>
+    ''' Opens a preset site in a new tab and records it in the address list and in history. The
+    ''' other preset menu handlers repeat these steps with their own address.
+    ''' </summary>
+    Private Sub DigitalBooksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DigitalBooksToolStripMenuItem.Click
+        ' Clears the previous site's icon so it is not shown beside the new page.
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        ' The new page lands at index Count - 1, so this selects it only while [int] equals the
+        ' tab count after Add. Example: with 2 tabs, Add makes 3 and the new tab is index 2, so
+        ' [int] must be 3 here and becomes 4. An index past the last tab throws.
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        ' Must remain the tab's first control, because every handler reads it back as
+        ' Controls.Item(0) and casts it to WebBrowser.
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        ' Keeps [int] one above the tab count for the next new tab. Removing a tab without
+        ' lowering it shifts every later SelectTab.
+        [int] += 1
+
+        combobox1.Text = "http://www.lexicon-site.example/"
+        ' Turns off the built-in menu so that a right-click shows ContextMenuStrip1 instead.
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.lexicon-site.example/")
+
+        Dim url As String = "http://www.lexicon-site.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        ' Items.Add does not check for duplicates, so each visit to a preset adds another entry.
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub ElToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.reading-shop.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.reading-shop.example/")
+
+        Dim url As String = "http://www.reading-shop.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub ElIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElIToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://morning-paper.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://morning-paper.example/")
+
+        Dim url As String = "http://morning-paper.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub ElImpericalDiarioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElImpericalDiarioToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.evening-paper.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.evening-paper.example/")
+
+        Dim url As String = "http://www.evening-paper.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub IDBMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IDBMSToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.institute-org.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.institute-org.example/")
+
+        Dim url As String = "http://www.institute-org.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub LoslibrosDigitalsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoslibrosDigitalsToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.ereader-shelf.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.ereader-shelf.example/")
+
+        Dim url As String = "http://www.ereader-shelf.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub NDNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NDNToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.headline-portal.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.headline-portal.example/")
+
+        Dim url As String = "http://www.headline-portal.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' </summary>
+    Private Sub NoticisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoticisToolStripMenuItem.Click
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        [int] += 1
+
+        combobox1.Text = "http://www.letters-weekly.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.letters-weekly.example/")
+
+        Dim url As String = "http://www.letters-weekly.example/"
+
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        combobox1.Text = url
+        combobox1.Items.Add(url)
+
+        My.Settings.vbhistory.Add(url)
+
+    End Sub
+
+    Private Sub Go_Btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Go_Btn.Click
+        Picture.Image = Nothing
+        ' This is read before Navigate, so history records the page being left. Url is Nothing
+        ' before the tab's first load, and ToString then throws.
+        Dim z As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+
+        My.Settings.vbhistory.Add(z)
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(Me.combobox1.Text)
+
+    End Sub
+
+    Private Sub Stop_Btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Stop_Btn.Click
+        ' Stops loading in the selected tab only.
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Stop()
+    End Sub
+
+    Private Sub combobox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles combobox1.KeyDown
+        Dim url As String = combobox1.Text
+        ' Plain Enter navigates the text as typed. Ctrl+Enter takes the completion branch below.
+        If e.KeyCode = Keys.Enter And Not e.Control Then
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+            Me.combobox1.Items.Add(combobox1.Text)
+            Dim a As String
+            ' Navigate returns before the page loads, so Url may still hold the previous address
+            ' here.
+            a = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+            My.Settings.vbhistory.Add(a)
+            Picture.Image = Nothing
+        ElseIf e.KeyCode = Keys.Enter And e.Control Then
+            If Not combobox1.Text = "" Then
+                Dim url2 As String = "http://www." & combobox1.Text & ".com"
+                combobox1.Text = url2
+                WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url2)
+                Me.combobox1.Items.Add(url2)
+                Dim b As String
+                b = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+                My.Settings.vbhistory.Add(b)
+                Picture.Image = Nothing
+            End If
+        End If
+    End Sub
+
+    Private Sub GoGoogle_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoGoogle_Btn.Click
+        ' EscapeDataString stops spaces and &, = or # in the query from breaking the URL: "a&b c"
+        ' becomes "a%26b%20c".
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.google.com.pk/search?rlz=1C1SKPL_enPK448PK448&aq=f&gcx=c&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(Me.combobox1.Text))
+    End Sub
+
+    Private Sub OpenNewWindowToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' The new window is a separate Form1 with its own tabs and counter, placed 20 pixels
+            ' right of this one.
+            Dim form As New Form1
+            form.Height = Me.Height
+            form.Width = Me.Width
+            form.Left = Me.Left + 20
+            form.Top = Me.Top
+            form.Show()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the start page in a new tab under the same index rule as the preset handlers. This tab
+    ''' also hooks NewWindow.
+    ''' </summary>
+    Private Sub OpenNewTabToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Picture.Image = Nothing
+
+        Dim m As New WebBrowser
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        m.Name = "Blue Browser"
+        m.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(m)
+
+
+        AddHandler m.ProgressChanged, AddressOf loading
+        AddHandler m.DocumentCompleted, AddressOf Done
+        AddHandler m.NewWindow, AddressOf me_NewWindow
+        [int] += 1
+
+        combobox1.Text = "http://www.start-portal.example/"
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.start-portal.example/")
+    End Sub
+
+    Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' Document is Nothing before the first page loads. The empty Catch swallows that and
+            ' any command failure.
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("Copy", False, vbNull)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Copy is enabled here because a selection now exists.
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("SelectAll", True, vbNull)
+        CopyToolStripMenuItem.Enabled = True
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowSaveAsDialog()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub ViewSourceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' DocumentText is the HTML the control already holds, not a fresh download.
+        Dim src As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).DocumentText
+        Dim srcViewer As New Form, srcBox As New TextBox
+        With srcViewer
+            .Size = New Size(600, 425)
+            .StartPosition = FormStartPosition.CenterScreen
+            .ShowIcon = False
+            .ShowInTaskbar = False
+            .Text = "Page Source"
+            .Controls.Add(srcBox)
+        End With
+        With srcBox
+            .Multiline = True
+            .ReadOnly = True
+            .Dock = DockStyle.Fill
+            .Text = src
+        End With
+        ' The dialog is modal, so the main window waits until the source viewer closes.
+        srcViewer.ShowDialog()
+    End Sub
+
+    Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Refresh()
+    End Sub
+
+    Private Sub BackToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoBack()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The status text is polled, so the status bar can lag the page by up to one timer
+        ' interval.
+        Me.ToolStripStatusLabel1.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).StatusText
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Picture.Image = Nothing
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoBack()
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        Picture.Image = Nothing
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoForward()
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Refresh()
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Picture.Image = Nothing
+        ' Loads the home page in the current tab instead of opening a new one.
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.start-portal.example")
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        Picture.Image = Nothing
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' A blank or relative address, a failed request or a non-image response all land in the
+        ' empty Catch, which leaves the icon cleared.
+        Try
+            Picture.Image = Nothing
+            Dim num As Integer = 0
+
+            ' Url is Nothing on a tab that has not loaded a page, and ToString then throws into
+            ' the Catch below.
+            combobox1.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+            Me.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).DocumentTitle & "- Blue Browser"
+
+            Dim _url As Uri
+            ' Parses the address bar text rather than Url, so that text must hold an absolute
+            ' address or the Uri constructor throws.
+            _url = New Uri(Me.combobox1.Text)
+            ' IP-address and other non-DNS hosts get no icon lookup, and Picture stays cleared.
+            If _url.HostNameType = UriHostNameType.Dns Then
+                Dim fav_url As String = "http://" & _url.Host & "/favicon.ico"
+                Dim imgrequest As System.Net.WebRequest = System.Net.WebRequest.Create(fav_url)
+                ' GetResponse blocks, so the tab switch waits on the UI thread until the icon
+                ' request finishes or fails.
+                Dim response As System.Net.HttpWebResponse = imgrequest.GetResponse()
+                Dim stream As System.IO.Stream = response.GetResponseStream()
+                ' The stream is left open because Image.FromStream needs it for as long as the
+                ' image is used.
+                Dim image As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
+                Picture.Image = image
+                Picture.Visible = True
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
