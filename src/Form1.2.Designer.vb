@@ -10,11 +10,11 @@ Partial Class Form1
     Friend WithEvents FennolioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FennolioToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents AlgoricBankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VelmevikBankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AZUPressToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents BibliotecaKlemathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BibliotecaGardavexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BlueBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator

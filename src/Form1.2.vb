@@ -6,7 +6,7 @@ Partial Public Class Form1
 #Region "File"
 
     'File Menu
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         Try
             ' Every tab command assumes the browser is the first control on the selected tab. The
             ' Try swallows the exception raised when no tab is selected or that control is not a
@@ -15,7 +15,9 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        ' End skips the shutdown that saves the settings, so they are saved here.
+        My.Settings.Save()
         End
     End Sub
 
@@ -24,7 +26,7 @@ Partial Public Class Form1
 #Region "Edit"
 
     'Edit Menu
-    Private Sub OpenNewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenNewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenNewWindowToolStripMenuItem.Click
         Try
             ' A separate Form1 instance with its own tabs and state; closing it does not close
             ' this one.
@@ -34,6 +36,7 @@ Partial Public Class Form1
             frm.Width = Me.Width
             ' Offset by 20 pixels so the copy does not sit exactly on top of this window. A window
             ' at Left 100 opens its copy at Left 120.
+            frm.StartPosition = FormStartPosition.Manual
             frm.Left = Me.Left + 20
             frm.Top = Me.Top
             frm.Show() 'show it
@@ -42,27 +45,27 @@ Partial Public Class Form1
     End Sub
 
     'Edit Menu
-    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
         Try
             ' Document is Nothing before any page has loaded, and that case lands in the Catch.
             CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Cut", False, vbNull) 'cut selected content
         Catch ex As Exception 'no active document
         End Try
     End Sub
-    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         Try
             CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Copy", False, vbNull) 'copy selected content
         Catch ex As Exception 'no active document
         End Try
     End Sub
-    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         ' Has an effect only where the page has a focused, editable element to receive the
         ' clipboard content.
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Paste", False, vbNull) 'paste copied/cut contents
 
 
     End Sub
-    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
         ' True lets the browser show its own UI for the command. A selection now exists, so Copy
         ' is enabled.
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", True, vbNull) 'selects all the contents
@@ -76,7 +79,7 @@ Partial Public Class Form1
 #Region "View"
 
     'View Menu
-    Private Sub AddressToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddressToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressToolbarToolStripMenuItem.Click
         Try
             ' Checked is the only record of the toolbar's state, and each toggle can be reached
             ' from two menu items. Both handlers set both items so that either one reads the same
@@ -94,7 +97,7 @@ Partial Public Class Form1
             MsgBox(ex.Message & "error")
         End Try
     End Sub
-    Private Sub MenuToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuToolbarToolStripMenuItem.Click
         Try
             If MenuToolbarToolStripMenuItem.Checked = False Then
                 MenuStrip1.Visible = True
@@ -109,7 +112,7 @@ Partial Public Class Form1
             MsgBox(ex.Message & "error")
         End Try
     End Sub
-    Private Sub StatusToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusToolbarToolStripMenuItem.Click
         Try
             If StatusToolbarToolStripMenuItem.Checked = False Then
                 StatusStrip1.Visible = True
@@ -124,7 +127,7 @@ Partial Public Class Form1
             MsgBox(ex.Message & "error")
         End Try
     End Sub
-    Private Sub NavigationToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NavigationToolbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigationToolbarToolStripMenuItem.Click
         Try
             If NavigationToolbarToolStripMenuItem.Checked = False Then
                 ToolStrip1.Visible = True
@@ -141,29 +144,29 @@ Partial Public Class Form1
     End Sub
 
 #Region "History module"
-    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Refresh()
 
 
     End Sub
-    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem.Click
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Stop()
 
 
     End Sub
-    Private Sub BackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToolStripMenuItem.Click
         ' GoBack and GoForward return False and do nothing when history has no page in that
         ' direction; the result is ignored.
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoBack()
 
 
     End Sub
-    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardToolStripMenuItem.Click
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoForward()
 
 
     End Sub
-    Private Sub GoHomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GoHomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoHomeToolStripMenuItem.Click
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoHome()
 
 
@@ -171,7 +174,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub ViewSourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ViewSourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSourceToolStripMenuItem.Click
         ' Read once, before the window is built, so the dialog shows a snapshot that does not
         ' follow later navigation in the tab.
         Dim sourceCode As String = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).DocumentText 'get page source
@@ -208,7 +211,7 @@ Partial Public Class Form1
 #Region "Zoom"
 
     'Zoom
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem2.Click
         ' Any failure, such as no selected tab, no ActiveX instance or no document yet, silently
         ' skips the remaining lines. A zoom request can then have no effect and show no message.
         On Error Resume Next
@@ -223,7 +226,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem3.Click
         On Error Resume Next
         Dim OLEobj
         OLEobj = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ActiveXInstance 'underlying ActiveX object
@@ -231,7 +234,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem4.Click
         On Error Resume Next
 
         Dim OLEobj
@@ -240,7 +243,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem5.Click
         On Error Resume Next
 
         Dim OLEobj
@@ -252,7 +255,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub FullScreenExitFullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FullScreenExitFullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullScreenExitFullScreenToolStripMenuItem.Click
         'switching to full screen
         If Not (Me.FormBorderStyle = FormBorderStyle.None And Me.WindowState = FormWindowState.Maximized) Then
             Me.FormBorderStyle = FormBorderStyle.None
@@ -274,7 +277,7 @@ Partial Public Class Form1
     End Sub
 
     'Properties
-    Private Sub WebsitePropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WebsitePropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsitePropertiesToolStripMenuItem.Click
         Try
             ' Shows the browser's own properties dialog for the current page; any failure is
             ' ignored.
@@ -287,7 +290,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub AddressToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddressToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressToolbarToolStripMenuItem1.Click
         Try
             If AddressToolbarToolStripMenuItem1.Checked = False Then
                 AddressBar_Pnl.Visible = True
@@ -302,7 +305,7 @@ Partial Public Class Form1
             MsgBox(ex.Message & "error")
         End Try
     End Sub
-    Private Sub MenuToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuToolbarToolStripMenuItem1.Click
         Try
             If MenuToolbarToolStripMenuItem1.Checked = False Then
                 MenuStrip1.Visible = True
@@ -318,7 +321,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub StatusStripToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusStripToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusStripToolStripMenuItem.Click
         Try
             ' Both status handlers read StatusToolbarToolStripMenuItem, not the item that was
             ' clicked. This works only while both items are kept in step, as every branch here
@@ -337,7 +340,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub NavigationToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NavigationToolbarToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigationToolbarToolStripMenuItem1.Click
         Try
             If NavigationToolbarToolStripMenuItem1.Checked = False Then
                 ToolStrip1.Visible = True
@@ -373,7 +376,7 @@ Partial Public Class Form1
     ''' at the site, then record it in history. The handlers below repeat these steps with other
     ''' addresses.
     ''' </summary>
-    Private Sub BribeTroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BribeTroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PagosEfectivoToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         ' The Integer 1 is converted to the string key "1", so every page added this way shares
@@ -426,7 +429,7 @@ Partial Public Class Form1
     ''' Same sequence as the handler above with a different preset address. A change to tab or
     ''' history handling must be made in every copy.
     ''' </summary>
-    Private Sub WeltaNixToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WeltaNixToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TheNewYorkPressToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
@@ -514,7 +517,7 @@ Partial Public Class Form1
         My.Settings.vbhistory.Add(Address) 'add Address to saved History file
     End Sub
 
-    Private Sub GardaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GardaRioToolStripMenuItem.Click
+    Private Sub GardaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AZUPressToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
@@ -600,7 +603,7 @@ Partial Public Class Form1
         My.Settings.vbhistory.Add(Address) 'add Address to saved History file
     End Sub
 
-    Private Sub ElteZaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElteZaToolStripMenuItem.Click
+    Private Sub ElteZaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookJugglingToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page

@@ -305,11 +305,11 @@ Partial Public Class Form1
 
     Private Sub Go_Btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Go_Btn.Click
         Picture.Image = Nothing
-        ' This is read before Navigate, so history records the page being left. Url is Nothing
-        ' before the tab's first load, and ToString then throws.
-        Dim z As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
-
-        My.Settings.vbhistory.Add(z)
+        ' This is read before Navigate, so history records the page being left, when there is one.
+        If WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url IsNot Nothing Then
+            Dim z As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+            My.Settings.vbhistory.Add(z)
+        End If
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(Me.combobox1.Text)
 
     End Sub
@@ -326,9 +326,8 @@ Partial Public Class Form1
             WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
             Me.combobox1.Items.Add(combobox1.Text)
             Dim a As String
-            ' Navigate returns before the page loads, so Url may still hold the previous address
-            ' here.
-            a = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+            ' Navigate returns before the page loads, so history records the address navigated to.
+            a = url
             My.Settings.vbhistory.Add(a)
             Picture.Image = Nothing
         ElseIf e.KeyCode = Keys.Enter And e.Control Then
@@ -338,7 +337,7 @@ Partial Public Class Form1
                 WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url2)
                 Me.combobox1.Items.Add(url2)
                 Dim b As String
-                b = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+                b = url2
                 My.Settings.vbhistory.Add(b)
                 Picture.Image = Nothing
             End If
@@ -351,13 +350,14 @@ Partial Public Class Form1
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.google.com.pk/search?rlz=1C1SKPL_enPK448PK448&aq=f&gcx=c&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(Me.combobox1.Text))
     End Sub
 
-    Private Sub OpenNewWindowToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenNewWindowToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenNewWindowToolStripMenuItem1.Click
         Try
             ' The new window is a separate Form1 with its own tabs and counter, placed 20 pixels
             ' right of this one.
             Dim form As New Form1
             form.Height = Me.Height
             form.Width = Me.Width
+            form.StartPosition = FormStartPosition.Manual
             form.Left = Me.Left + 20
             form.Top = Me.Top
             form.Show()
@@ -370,7 +370,7 @@ Partial Public Class Form1
     ''' Opens the start page in a new tab under the same index rule as the preset handlers. This tab
     ''' also hooks NewWindow.
     ''' </summary>
-    Private Sub OpenNewTabToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenNewTabToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenNewTabToolStripMenuItem1.Click, OpenNewTabToolStripMenuItem.Click
         Picture.Image = Nothing
 
         Dim m As New WebBrowser
@@ -392,7 +392,7 @@ Partial Public Class Form1
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.start-portal.example/")
     End Sub
 
-    Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
         Try
             ' Document is Nothing before the first page loads. The empty Catch swallows that and
             ' any command failure.
@@ -402,13 +402,13 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem1.Click
         ' Copy is enabled here because a selection now exists.
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("SelectAll", True, vbNull)
         CopyToolStripMenuItem.Enabled = True
     End Sub
 
-    Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem1.Click, SaveAsToolStripMenuItem.Click
         Try
             WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowSaveAsDialog()
 
@@ -417,7 +417,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem1.Click
         Try
             WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
         Catch ex As Exception
@@ -425,7 +425,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ViewSourceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ViewSourceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSourceToolStripMenuItem1.Click
         ' DocumentText is the HTML the control already holds, not a fresh download.
         Dim src As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).DocumentText
         Dim srcViewer As New Form, srcBox As New TextBox
@@ -447,15 +447,15 @@ Partial Public Class Form1
         srcViewer.ShowDialog()
     End Sub
 
-    Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Refresh()
     End Sub
 
-    Private Sub BackToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BackToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToolStripMenuItem1.Click
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoBack()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The status text is polled, so the status bar can lag the page by up to one timer
         ' interval.
         Me.ToolStripStatusLabel1.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).StatusText
@@ -486,7 +486,7 @@ Partial Public Class Form1
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' A blank or relative address, a failed request or a non-image response all land in the
         ' empty Catch, which leaves the icon cleared.
         Try
@@ -520,6 +520,95 @@ Partial Public Class Form1
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ' The tab commands read the selected tab's first control through this cast.
+    Private Function WebBrowser(ByVal control As Control) As WebBrowser
+        Return CType(control, WebBrowser)
+    End Function
+
+    ' The window opens with the browser field in a first tab, with the same steps as Open New Tab.
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If My.Settings.vbhistory Is Nothing Then My.Settings.vbhistory = New System.Collections.Specialized.StringCollection
+        If My.Settings.bookmarks Is Nothing Then My.Settings.bookmarks = New System.Collections.Specialized.StringCollection
+        TabControl1.TabPages.Add(1, "New Page")
+        TabControl1.SelectTab([int] - 1)
+        browser.Name = "Blue Browser"
+        browser.Dock = DockStyle.Fill
+        TabControl1.SelectedTab.Controls.Add(browser)
+        AddHandler browser.ProgressChanged, AddressOf loading
+        AddHandler browser.DocumentCompleted, AddressOf Done
+        AddHandler browser.NewWindow, AddressOf me_NewWindow
+        [int] += 1
+
+        combobox1.Text = "http://www.start-portal.example/"
+        browser.IsWebBrowserContextMenuEnabled = False
+        browser.ContextMenuStrip = Me.ContextMenuStrip1
+        browser.Navigate("http://www.start-portal.example/")
+    End Sub
+
+    ' Progress of the loading page; CurrentProgress is -1 when done, so it is kept within the bar.
+    Private Sub loading(ByVal sender As Object, ByVal e As WebBrowserProgressChangedEventArgs)
+        ToolStripProgressBar1.Maximum = CInt(e.MaximumProgress)
+        ToolStripProgressBar1.Value = Math.Max(0, Math.Min(CInt(e.CurrentProgress), ToolStripProgressBar1.Maximum))
+    End Sub
+
+    ' The tab takes the page title; the address bar and window title follow the selected tab only.
+    Private Sub Done(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
+        CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
+        If sender Is TabControl1.SelectedTab.Controls.Item(0) Then
+            combobox1.Text = e.Url.ToString
+            Me.Text = CType(sender, WebBrowser).DocumentTitle & "- Blue Browser"
+        End If
+    End Sub
+
+    ' A link that asks for a new window opens in a new tab of this window; StatusText holds it.
+    Private Sub me_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        e.Cancel = True
+        nav = CType(sender, WebBrowser).StatusText
+        OpenNewTabToolStripMenuItem1_Click(sender, e)
+        combobox1.Text = nav
+        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(nav)
+    End Sub
+
+    ' The last tab stays: every command and Timer1 read the selected tab.
+    Private Sub CloseCurrenTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseCurrenTabToolStripMenuItem.Click
+        If TabControl1.TabCount > 1 Then
+            TabControl1.TabPages.Remove(TabControl1.SelectedTab)
+            [int] -= 1
+        End If
+    End Sub
+
+    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
+        Try
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPageSetupDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+        Try
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintPreviewDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' Opens the link under the pointer, which the status text holds, in the current tab.
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        nav = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).StatusText
+        If nav <> "" Then
+            combobox1.Text = nav
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(nav)
+        End If
+    End Sub
+
+    ' Alt shows a hidden menu toolbar again, the only way back once it is hidden.
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Menu Then
+            MenuStrip1.Visible = True
+            MenuToolbarToolStripMenuItem.Checked = True
+            MenuToolbarToolStripMenuItem1.Checked = True
+        End If
     End Sub
 
 End Class

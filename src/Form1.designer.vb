@@ -1074,6 +1074,7 @@ Partial Class Form1
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
+        Me.KeyPreview = True
         Me.Name = "Form1"
         Me.Text = "Blue Browser"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
