@@ -13,12 +13,14 @@ Friend Module Drive
     End Sub
 
     ' Runs click, and act on the modal window it opens, from a timer that ticks inside that
-    ' window's message loop. What act throws closes the window and is thrown here.
+    ' window's message loop. What act throws closes the window and is thrown here. The window is
+    ' disposed afterwards: a closed dialog left to the finalizer crashes Mono at unload.
     Friend Sub ClickWith(ByVal click As Action, ByVal act As Action(Of Form))
         Dim failure As Exception = Nothing
+        Dim d As Form = Nothing
         Dim t As New Timer With {.Interval = 20}
         AddHandler t.Tick, Sub()
-                               Dim d As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Modal)
+                               d = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Modal)
                                If d Is Nothing Then Return
                                t.Stop()
                                Try
@@ -31,6 +33,7 @@ Friend Module Drive
         t.Start()
         click()
         t.Dispose()
+        If d IsNot Nothing Then d.Dispose()
         If failure IsNot Nothing Then Throw failure
     End Sub
 End Module
