@@ -59,17 +59,23 @@ Partial Public Class Form1
         End Try
     End Sub
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        ' Has an effect only where the page has a focused, editable element to receive the
-        ' clipboard content.
-        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Paste", False, vbNull) 'paste copied/cut contents
+        Try
+            ' Has an effect only where the page has a focused, editable element to receive the
+            ' clipboard content.
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Paste", False, vbNull) 'paste copied/cut contents
+        Catch ex As Exception 'no active document
+        End Try
 
 
     End Sub
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
-        ' True lets the browser show its own UI for the command. A selection now exists, so Copy
-        ' is enabled.
-        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", True, vbNull) 'selects all the contents
-        CopyToolStripMenuItem.Enabled = True
+        Try
+            ' True lets the browser show its own UI for the command. A selection now exists, so Copy
+            ' is enabled.
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", True, vbNull) 'selects all the contents
+            CopyToolStripMenuItem.Enabled = True
+        Catch ex As Exception 'no active document
+        End Try
 
 
     End Sub
@@ -200,8 +206,9 @@ Partial Public Class Form1
         End With
 
         ' ShowDialog blocks this form until the source window closes, so only one source window
-        ' can be open from it at a time.
+        ' can be open from it at a time. A closed dialog is not disposed by itself.
         viewSource.ShowDialog() 'show form
+        viewSource.Dispose()
    
 
 

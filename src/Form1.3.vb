@@ -403,9 +403,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem1.Click
-        ' Copy is enabled here because a selection now exists.
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("SelectAll", True, vbNull)
-        CopyToolStripMenuItem.Enabled = True
+        Try
+            ' Copy is enabled here because a selection now exists.
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("SelectAll", True, vbNull)
+            CopyToolStripMenuItem.Enabled = True
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem1.Click, SaveAsToolStripMenuItem.Click
@@ -445,6 +449,7 @@ Partial Public Class Form1
         End With
         ' The dialog is modal, so the main window waits until the source viewer closes.
         srcViewer.ShowDialog()
+        srcViewer.Dispose()
     End Sub
 
     Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
@@ -483,7 +488,11 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Picture.Image = Nothing
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+        Try
+            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
@@ -508,13 +517,16 @@ Partial Public Class Form1
                 Dim imgrequest As System.Net.WebRequest = System.Net.WebRequest.Create(fav_url)
                 ' GetResponse blocks, so the tab switch waits on the UI thread until the icon
                 ' request finishes or fails.
-                Dim response As System.Net.HttpWebResponse = imgrequest.GetResponse()
-                Dim stream As System.IO.Stream = response.GetResponseStream()
-                ' The stream is left open because Image.FromStream needs it for as long as the
-                ' image is used.
-                Dim image As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
-                Picture.Image = image
-                Picture.Visible = True
+                ' The response is closed, even on a failure, so the host's connection is freed.
+                Using response As System.Net.HttpWebResponse = imgrequest.GetResponse()
+                    ' The body is copied because Image.FromStream needs its stream for as long
+                    ' as the image is used.
+                    Dim stream As New System.IO.MemoryStream
+                    response.GetResponseStream().CopyTo(stream)
+                    Dim image As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
+                    Picture.Image = image
+                    Picture.Visible = True
+                End Using
             End If
 
         Catch ex As Exception

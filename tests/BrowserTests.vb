@@ -128,6 +128,23 @@ Public Class BrowserTests
         Next
     End Sub
 
+    ' Before any page has loaded the tab has no document to paste into, select or print: the
+    ' window must keep running.
+    <Fact>
+    Public Sub PasteSelectAllAndPrintOnATabWithNoPageKeepTheWindow()
+        For Each item As ToolStripItem In {f.PasteToolStripMenuItem, f.SelectAllToolStripMenuItem, f.SelectAllToolStripMenuItem1, f.ToolStripButton5}
+            item.PerformClick()
+        Next
+        Assert.Equal(1, f.TabControl1.TabCount)
+    End Sub
+
+    ' A shortcut bound to two commands reaches only one: Ctrl+X must cut, not close the program.
+    <Fact>
+    Public Sub EachMenuShortcutRunsOneCommand()
+        Dim shortcuts As List(Of Keys) = f.MenuStrip1.Items.OfType(Of ToolStripMenuItem).SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)).Select(Function(i) i.ShortcutKeys).Where(Function(k) k <> Keys.None).ToList
+        Assert.Equal(shortcuts.Count, shortcuts.Distinct.Count)
+    End Sub
+
     <Fact>
     Public Sub EveryFennolioItemOpensItsOwnSiteInANewTabAndRecordsIt()
         Dim seen As New List(Of String)
