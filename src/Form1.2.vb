@@ -383,7 +383,7 @@ Partial Public Class Form1
     ''' at the site, then record it in history. The handlers below repeat these steps with other
     ''' addresses.
     ''' </summary>
-    Private Sub BribeTroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PagosEfectivoToolStripMenuItem.Click
+    Private Sub PagosEfectivoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PagosEfectivoToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         ' The Integer 1 is converted to the string key "1", so every page added this way shares
@@ -436,7 +436,7 @@ Partial Public Class Form1
     ''' Same sequence as the handler above with a different preset address. A change to tab or
     ''' history handling must be made in every copy.
     ''' </summary>
-    Private Sub WeltaNixToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TheNewYorkPressToolStripMenuItem.Click
+    Private Sub TheNewYorkPressToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TheNewYorkPressToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
@@ -524,7 +524,7 @@ Partial Public Class Form1
         My.Settings.vbhistory.Add(Address) 'add Address to saved History file
     End Sub
 
-    Private Sub GardaRioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AZUPressToolStripMenuItem.Click
+    Private Sub AZUPressToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AZUPressToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
@@ -610,7 +610,7 @@ Partial Public Class Form1
         My.Settings.vbhistory.Add(Address) 'add Address to saved History file
     End Sub
 
-    Private Sub ElteZaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookJugglingToolStripMenuItem.Click
+    Private Sub BookJugglingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookJugglingToolStripMenuItem.Click
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
