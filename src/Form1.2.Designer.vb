@@ -20,11 +20,11 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BookJugglingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents DigitalBooksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiccionarioGardavexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ElToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DigitalBooksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ElIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ElDiarioDeNewYorkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ElImpericalDiarioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator

@@ -24,7 +24,7 @@ Partial Public Class Form1
     ''' Opens a preset site in a new tab and records it in the address list and in history. The
     ''' other preset menu handlers repeat these steps with their own address.
     ''' </summary>
-    Private Sub DigitalBooksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DigitalBooksToolStripMenuItem.Click
+    Private Sub DiccionarioGardavexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiccionarioGardavexToolStripMenuItem.Click
         ' Clears the previous site's icon so it is not shown beside the new page.
         Picture.Image = Nothing
 
@@ -66,9 +66,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
-    Private Sub ElToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElToolStripMenuItem.Click
+    Private Sub DigitalBooksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DigitalBooksToolStripMenuItem.Click
         Picture.Image = Nothing
 
         Dim m As New WebBrowser
@@ -100,9 +100,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
-    Private Sub ElIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElIToolStripMenuItem.Click
+    Private Sub ElDiarioDeNewYorkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElDiarioDeNewYorkToolStripMenuItem.Click
         Picture.Image = Nothing
 
         Dim m As New WebBrowser
@@ -134,7 +134,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
     Private Sub ElImpericalDiarioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElImpericalDiarioToolStripMenuItem.Click
         Picture.Image = Nothing
@@ -168,7 +168,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
     Private Sub IDBMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IDBMSToolStripMenuItem.Click
         Picture.Image = Nothing
@@ -202,7 +202,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
     Private Sub LoslibrosDigitalsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoslibrosDigitalsToolStripMenuItem.Click
         Picture.Image = Nothing
@@ -236,7 +236,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
     Private Sub NDNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NDNToolStripMenuItem.Click
         Picture.Image = Nothing
@@ -270,7 +270,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same steps as DigitalBooksToolStripMenuItem_Click, with this handler's address.
+    ''' Same steps as DiccionarioGardavexToolStripMenuItem_Click, with this handler's address.
     ''' </summary>
     Private Sub NoticisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoticisToolStripMenuItem.Click
         Picture.Image = Nothing

@@ -83,11 +83,11 @@ Partial Class Form1
         Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator()
         Me.BookJugglingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator()
-        Me.DigitalBooksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DiccionarioGardavexToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator21 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ElToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DigitalBooksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator22 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ElIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ElDiarioDeNewYorkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator23 = New System.Windows.Forms.ToolStripSeparator()
         Me.ElImpericalDiarioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator24 = New System.Windows.Forms.ToolStripSeparator()
@@ -556,7 +556,7 @@ Partial Class Form1
         '
         'FennolioToolStripMenuItem
         '
-        Me.FennolioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FennolioToolStripMenuItem1, Me.ToolStripSeparator15, Me.VelmevikBankToolStripMenuItem, Me.ToolStripSeparator16, Me.AZUPressToolStripMenuItem, Me.ToolStripSeparator17, Me.BibliotecaGardavexToolStripMenuItem, Me.ToolStripSeparator18, Me.BlueBrowserToolStripMenuItem, Me.ToolStripSeparator19, Me.BookJugglingToolStripMenuItem, Me.ToolStripSeparator20, Me.DigitalBooksToolStripMenuItem, Me.ToolStripSeparator21, Me.ElToolStripMenuItem, Me.ToolStripSeparator22, Me.ElIToolStripMenuItem, Me.ToolStripSeparator23, Me.ElImpericalDiarioToolStripMenuItem, Me.ToolStripSeparator24, Me.IDBMSToolStripMenuItem, Me.ToolStripSeparator25, Me.LoslibrosDigitalsToolStripMenuItem, Me.ToolStripSeparator26, Me.NDNToolStripMenuItem, Me.ToolStripSeparator27, Me.NoticisToolStripMenuItem, Me.ToolStripSeparator39, Me.PagosEfectivoToolStripMenuItem, Me.ToolStripSeparator40, Me.TheNewYorkPressToolStripMenuItem})
+        Me.FennolioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FennolioToolStripMenuItem1, Me.ToolStripSeparator15, Me.VelmevikBankToolStripMenuItem, Me.ToolStripSeparator16, Me.AZUPressToolStripMenuItem, Me.ToolStripSeparator17, Me.BibliotecaGardavexToolStripMenuItem, Me.ToolStripSeparator18, Me.BlueBrowserToolStripMenuItem, Me.ToolStripSeparator19, Me.BookJugglingToolStripMenuItem, Me.ToolStripSeparator20, Me.DiccionarioGardavexToolStripMenuItem, Me.ToolStripSeparator21, Me.DigitalBooksToolStripMenuItem, Me.ToolStripSeparator22, Me.ElDiarioDeNewYorkToolStripMenuItem, Me.ToolStripSeparator23, Me.ElImpericalDiarioToolStripMenuItem, Me.ToolStripSeparator24, Me.IDBMSToolStripMenuItem, Me.ToolStripSeparator25, Me.LoslibrosDigitalsToolStripMenuItem, Me.ToolStripSeparator26, Me.NDNToolStripMenuItem, Me.ToolStripSeparator27, Me.NoticisToolStripMenuItem, Me.ToolStripSeparator39, Me.PagosEfectivoToolStripMenuItem, Me.ToolStripSeparator40, Me.TheNewYorkPressToolStripMenuItem})
         Me.FennolioToolStripMenuItem.Name = "FennolioToolStripMenuItem"
         Me.FennolioToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
         Me.FennolioToolStripMenuItem.Text = "Fennolio"
@@ -632,36 +632,36 @@ Partial Class Form1
         Me.ToolStripSeparator20.Name = "ToolStripSeparator20"
         Me.ToolStripSeparator20.Size = New System.Drawing.Size(186, 6)
         '
-        'DigitalBooksToolStripMenuItem
+        'DiccionarioGardavexToolStripMenuItem
         '
-        Me.DigitalBooksToolStripMenuItem.Image = CType(resources.GetObject("DigitalBooksToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.DigitalBooksToolStripMenuItem.Name = "DigitalBooksToolStripMenuItem"
-        Me.DigitalBooksToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.DigitalBooksToolStripMenuItem.Text = "Diccionario Gardavex"
+        Me.DiccionarioGardavexToolStripMenuItem.Image = CType(resources.GetObject("DiccionarioGardavexToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.DiccionarioGardavexToolStripMenuItem.Name = "DiccionarioGardavexToolStripMenuItem"
+        Me.DiccionarioGardavexToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.DiccionarioGardavexToolStripMenuItem.Text = "Diccionario Gardavex"
         '
         'ToolStripSeparator21
         '
         Me.ToolStripSeparator21.Name = "ToolStripSeparator21"
         Me.ToolStripSeparator21.Size = New System.Drawing.Size(186, 6)
         '
-        'ElToolStripMenuItem
+        'DigitalBooksToolStripMenuItem
         '
-        Me.ElToolStripMenuItem.Image = CType(resources.GetObject("ElToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ElToolStripMenuItem.Name = "ElToolStripMenuItem"
-        Me.ElToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.ElToolStripMenuItem.Text = "Digital Books"
+        Me.DigitalBooksToolStripMenuItem.Image = CType(resources.GetObject("DigitalBooksToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.DigitalBooksToolStripMenuItem.Name = "DigitalBooksToolStripMenuItem"
+        Me.DigitalBooksToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.DigitalBooksToolStripMenuItem.Text = "Digital Books"
         '
         'ToolStripSeparator22
         '
         Me.ToolStripSeparator22.Name = "ToolStripSeparator22"
         Me.ToolStripSeparator22.Size = New System.Drawing.Size(186, 6)
         '
-        'ElIToolStripMenuItem
+        'ElDiarioDeNewYorkToolStripMenuItem
         '
-        Me.ElIToolStripMenuItem.Image = CType(resources.GetObject("ElIToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ElIToolStripMenuItem.Name = "ElIToolStripMenuItem"
-        Me.ElIToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.ElIToolStripMenuItem.Text = " El Diario de New York"
+        Me.ElDiarioDeNewYorkToolStripMenuItem.Image = CType(resources.GetObject("ElDiarioDeNewYorkToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.ElDiarioDeNewYorkToolStripMenuItem.Name = "ElDiarioDeNewYorkToolStripMenuItem"
+        Me.ElDiarioDeNewYorkToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.ElDiarioDeNewYorkToolStripMenuItem.Text = " El Diario de New York"
         '
         'ToolStripSeparator23
         '
