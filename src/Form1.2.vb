@@ -389,10 +389,10 @@ Partial Public Class Form1
         ' The Integer 1 is converted to the string key "1", so every page added this way shares
         ' the same key. The caption the user sees is "New Page".
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        ' The new page is always appended last, so this selects it only while int is one more than
-        ' the tab count before the add. With 2 tabs open, int must be 3: the new tab gets index 2,
-        ' and int then becomes 4.
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        ' The new page is always appended last, so this selects it only while nextTab is one more
+        ' than the tab count before the add. With 2 tabs open, nextTab must be 3: the new tab gets
+        ' index 2, and nextTab then becomes 4.
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         ' Every browser created this way gets the same Name, so looking a control up by name
         ' cannot tell tabs apart.
         WebBrowser.Name = "Blue Browser"
@@ -403,10 +403,10 @@ Partial Public Class Form1
         ' the same loading and Done methods, with the raising browser as sender.
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        ' Keeps int one ahead of the tab count for the next new tab. Any code that adds or removes
-        ' tab pages has to move int in step, or SelectTab lands on the wrong page or an index out
-        ' of range.
-        int = int + 1
+        ' Keeps nextTab one ahead of the tab count for the next new tab. Any code that adds or
+        ' removes tab pages has to move nextTab in step, or SelectTab lands on the wrong page or an
+        ' index out of range.
+        nextTab = nextTab + 1
 
 
         'open home page
@@ -440,14 +440,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.citynews.example/"
@@ -470,14 +470,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.homesite.example/"
@@ -499,14 +499,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.bankingsite.example/"
@@ -528,14 +528,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.publisher.example/"
@@ -556,14 +556,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.library.example/"
@@ -585,14 +585,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.productsite.example/"
@@ -614,14 +614,14 @@ Partial Public Class Form1
         Picture.Image = Nothing
         Dim WebBrowser As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page") 'add new tab page
-        TabControl1.SelectTab(int - 1) 'go to new tab page
+        TabControl1.SelectTab(nextTab - 1) 'go to new tab page
         WebBrowser.Name = "Blue Browser"
         WebBrowser.Dock = DockStyle.Fill 'dock new instance of WebBrowser on page
         ' dynamically create controls in collections!!!
         TabControl1.SelectedTab.Controls.Add(WebBrowser) 'add it to tab page
         AddHandler WebBrowser.ProgressChanged, AddressOf loading
         AddHandler WebBrowser.DocumentCompleted, AddressOf Done
-        int = int + 1
+        nextTab = nextTab + 1
 
 
         Dim url As String = "http://www.readingclub.example/"

@@ -31,10 +31,10 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        ' The new page lands at index Count - 1, so this selects it only while [int] equals the
+        ' The new page lands at index Count - 1, so this selects it only while nextTab equals the
         ' tab count after Add. Example: with 2 tabs, Add makes 3 and the new tab is index 2, so
-        ' [int] must be 3 here and becomes 4. An index past the last tab throws.
-        TabControl1.SelectTab([int] - 1)
+        ' nextTab must be 3 here and becomes 4. An index past the last tab throws.
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         ' Must remain the tab's first control, because every handler reads it back as
@@ -44,9 +44,9 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        ' Keeps [int] one above the tab count for the next new tab. Removing a tab without
+        ' Keeps nextTab one above the tab count for the next new tab. Removing a tab without
         ' lowering it shifts every later SelectTab.
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.lexicon-site.example/"
         ' Turns off the built-in menu so that a right-click shows ContextMenuStrip1 instead.
@@ -74,7 +74,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -82,7 +82,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.reading-shop.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -108,7 +108,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -116,7 +116,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://morning-paper.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -142,7 +142,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -150,7 +150,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.evening-paper.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -176,7 +176,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -184,7 +184,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.institute-org.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -210,7 +210,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -218,7 +218,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.ereader-shelf.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -244,7 +244,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -252,7 +252,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.headline-portal.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -278,7 +278,7 @@ Partial Public Class Form1
         Dim m As New WebBrowser
 
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -286,7 +286,7 @@ Partial Public Class Form1
 
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.letters-weekly.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -375,7 +375,7 @@ Partial Public Class Form1
 
         Dim m As New WebBrowser
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         m.Name = "Blue Browser"
         m.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(m)
@@ -384,7 +384,7 @@ Partial Public Class Form1
         AddHandler m.ProgressChanged, AddressOf loading
         AddHandler m.DocumentCompleted, AddressOf Done
         AddHandler m.NewWindow, AddressOf me_NewWindow
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.start-portal.example/"
         WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
@@ -544,14 +544,14 @@ Partial Public Class Form1
         If My.Settings.vbhistory Is Nothing Then My.Settings.vbhistory = New System.Collections.Specialized.StringCollection
         If My.Settings.bookmarks Is Nothing Then My.Settings.bookmarks = New System.Collections.Specialized.StringCollection
         TabControl1.TabPages.Add(1, "New Page")
-        TabControl1.SelectTab([int] - 1)
+        TabControl1.SelectTab(nextTab - 1)
         browser.Name = "Blue Browser"
         browser.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(browser)
         AddHandler browser.ProgressChanged, AddressOf loading
         AddHandler browser.DocumentCompleted, AddressOf Done
         AddHandler browser.NewWindow, AddressOf me_NewWindow
-        [int] += 1
+        nextTab += 1
 
         combobox1.Text = "http://www.start-portal.example/"
         browser.IsWebBrowserContextMenuEnabled = False
@@ -587,7 +587,7 @@ Partial Public Class Form1
     Private Sub CloseCurrenTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseCurrenTabToolStripMenuItem.Click
         If TabControl1.TabCount > 1 Then
             TabControl1.TabPages.Remove(TabControl1.SelectedTab)
-            [int] -= 1
+            nextTab -= 1
         End If
     End Sub
 

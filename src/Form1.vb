@@ -137,7 +137,7 @@ Partial Public Class Form1
     ''' These fields are Public, so any code holding a reference to the form can change them between
     ''' events.
     ''' </summary>
-    Public int As Integer = 1
+    Public nextTab As Integer = 1
     ''' <summary>
     ''' url and nav start as Nothing rather than an empty string. Visual Basic string comparison and
     ''' concatenation treat Nothing as an empty string, but calling a method on it throws.
