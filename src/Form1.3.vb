@@ -50,13 +50,13 @@ Partial Public Class Form1
 
         combobox1.Text = "http://www.lexicon-site.example/"
         ' Turns off the built-in menu so that a right-click shows ContextMenuStrip1 instead.
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.lexicon-site.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.lexicon-site.example/")
 
         Dim url As String = "http://www.lexicon-site.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         ' Items.Add does not check for duplicates, so each visit to a preset adds another entry.
         combobox1.Items.Add(url)
@@ -85,13 +85,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.reading-shop.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.reading-shop.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.reading-shop.example/")
 
         Dim url As String = "http://www.reading-shop.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -119,13 +119,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://morning-paper.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://morning-paper.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://morning-paper.example/")
 
         Dim url As String = "http://morning-paper.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -153,13 +153,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.evening-paper.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.evening-paper.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.evening-paper.example/")
 
         Dim url As String = "http://www.evening-paper.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -187,13 +187,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.institute-org.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.institute-org.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.institute-org.example/")
 
         Dim url As String = "http://www.institute-org.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -221,13 +221,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.ereader-shelf.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.ereader-shelf.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.ereader-shelf.example/")
 
         Dim url As String = "http://www.ereader-shelf.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -255,13 +255,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.headline-portal.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.headline-portal.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.headline-portal.example/")
 
         Dim url As String = "http://www.headline-portal.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -289,13 +289,13 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.letters-weekly.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.letters-weekly.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.letters-weekly.example/")
 
         Dim url As String = "http://www.letters-weekly.example/"
 
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
         combobox1.Text = url
         combobox1.Items.Add(url)
 
@@ -306,24 +306,24 @@ Partial Public Class Form1
     Private Sub Go_Btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Go_Btn.Click
         Picture.Image = Nothing
         ' This is read before Navigate, so history records the page being left, when there is one.
-        If WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url IsNot Nothing Then
-            Dim z As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
+        If CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url IsNot Nothing Then
+            Dim z As String = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url.ToString
             My.Settings.vbhistory.Add(z)
         End If
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(Me.combobox1.Text)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(Me.combobox1.Text)
 
     End Sub
 
     Private Sub Stop_Btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Stop_Btn.Click
         ' Stops loading in the selected tab only.
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Stop()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Stop()
     End Sub
 
     Private Sub combobox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles combobox1.KeyDown
         Dim url As String = combobox1.Text
         ' Plain Enter navigates the text as typed. Ctrl+Enter takes the completion branch below.
         If e.KeyCode = Keys.Enter And Not e.Control Then
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url)
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
             Me.combobox1.Items.Add(combobox1.Text)
             Dim a As String
             ' Navigate returns before the page loads, so history records the address navigated to.
@@ -334,7 +334,7 @@ Partial Public Class Form1
             If Not combobox1.Text = "" Then
                 Dim url2 As String = "http://www." & combobox1.Text & ".com"
                 combobox1.Text = url2
-                WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(url2)
+                CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url2)
                 Me.combobox1.Items.Add(url2)
                 Dim b As String
                 b = url2
@@ -347,7 +347,7 @@ Partial Public Class Form1
     Private Sub GoGoogle_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoGoogle_Btn.Click
         ' EscapeDataString stops spaces and &, = or # in the query from breaking the URL: "a&b c"
         ' becomes "a%26b%20c".
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.google.com.pk/search?rlz=1C1SKPL_enPK448PK448&aq=f&gcx=c&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(Me.combobox1.Text))
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.google.com.pk/search?rlz=1C1SKPL_enPK448PK448&aq=f&gcx=c&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(Me.combobox1.Text))
     End Sub
 
     Private Sub OpenNewWindowToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenNewWindowToolStripMenuItem1.Click
@@ -387,16 +387,16 @@ Partial Public Class Form1
         nextTab += 1
 
         combobox1.Text = "http://www.start-portal.example/"
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).IsWebBrowserContextMenuEnabled = False
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ContextMenuStrip = Me.ContextMenuStrip1
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.start-portal.example/")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).IsWebBrowserContextMenuEnabled = False
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ContextMenuStrip = Me.ContextMenuStrip1
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.start-portal.example/")
     End Sub
 
     Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
         Try
             ' Document is Nothing before the first page loads. The empty Catch swallows that and
             ' any command failure.
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("Copy", False, vbNull)
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("Copy", False, vbNull)
         Catch ex As Exception
 
         End Try
@@ -405,7 +405,7 @@ Partial Public Class Form1
     Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem1.Click
         Try
             ' Copy is enabled here because a selection now exists.
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Document.ExecCommand("SelectAll", True, vbNull)
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", True, vbNull)
             CopyToolStripMenuItem.Enabled = True
         Catch ex As Exception
 
@@ -414,7 +414,7 @@ Partial Public Class Form1
 
     Private Sub SaveAsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem1.Click, SaveAsToolStripMenuItem.Click
         Try
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowSaveAsDialog()
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ShowSaveAsDialog()
 
         Catch ex As Exception
 
@@ -423,7 +423,7 @@ Partial Public Class Form1
 
     Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem1.Click
         Try
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ShowPrintDialog()
         Catch ex As Exception
 
         End Try
@@ -431,7 +431,7 @@ Partial Public Class Form1
 
     Private Sub ViewSourceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewSourceToolStripMenuItem1.Click
         ' DocumentText is the HTML the control already holds, not a fresh download.
-        Dim src As String = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).DocumentText
+        Dim src As String = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).DocumentText
         Dim srcViewer As New Form, srcBox As New TextBox
         With srcViewer
             .Size = New Size(600, 425)
@@ -453,43 +453,43 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Refresh()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Refresh()
     End Sub
 
     Private Sub BackToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToolStripMenuItem1.Click
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoBack()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoBack()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The status text is polled, so the status bar can lag the page by up to one timer
         ' interval.
-        Me.ToolStripStatusLabel1.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).StatusText
+        Me.ToolStripStatusLabel1.Text = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).StatusText
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Picture.Image = Nothing
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoBack()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoBack()
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Picture.Image = Nothing
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).GoForward()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).GoForward()
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Refresh()
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Refresh()
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Picture.Image = Nothing
         ' Loads the home page in the current tab instead of opening a new one.
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate("http://www.start-portal.example")
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("http://www.start-portal.example")
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Picture.Image = Nothing
         Try
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintDialog()
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ShowPrintDialog()
         Catch ex As Exception
 
         End Try
@@ -504,8 +504,8 @@ Partial Public Class Form1
 
             ' Url is Nothing on a tab that has not loaded a page, and ToString then throws into
             ' the Catch below.
-            combobox1.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Url.ToString
-            Me.Text = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).DocumentTitle & "- Blue Browser"
+            combobox1.Text = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url.ToString
+            Me.Text = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).DocumentTitle & "- Blue Browser"
 
             Dim _url As Uri
             ' Parses the address bar text rather than Url, so that text must hold an absolute
@@ -533,11 +533,6 @@ Partial Public Class Form1
 
         End Try
     End Sub
-
-    ' The tab commands read the selected tab's first control through this cast.
-    Private Function WebBrowser(ByVal control As Control) As WebBrowser
-        Return CType(control, WebBrowser)
-    End Function
 
     ' The window opens with the browser field in a first tab, with the same steps as Open New Tab.
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -580,7 +575,7 @@ Partial Public Class Form1
         nav = CType(sender, WebBrowser).StatusText
         OpenNewTabToolStripMenuItem1_Click(sender, e)
         combobox1.Text = nav
-        WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(nav)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(nav)
     End Sub
 
     ' The last tab stays: every command and Timer1 read the selected tab.
@@ -593,24 +588,24 @@ Partial Public Class Form1
 
     Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
         Try
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPageSetupDialog()
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ShowPageSetupDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         Try
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).ShowPrintPreviewDialog()
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).ShowPrintPreviewDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     ' Opens the link under the pointer, which the status text holds, in the current tab.
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        nav = WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).StatusText
+        nav = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).StatusText
         If nav <> "" Then
             combobox1.Text = nav
-            WebBrowser(TabControl1.SelectedTab.Controls.Item(0)).Navigate(nav)
+            CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(nav)
         End If
     End Sub
 
