@@ -307,8 +307,7 @@ Partial Public Class Form1
         Picture.Image = Nothing
         ' This is read before Navigate, so history records the page being left, when there is one.
         If CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url IsNot Nothing Then
-            Dim z As String = CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url.ToString
-            My.Settings.vbhistory.Add(z)
+            My.Settings.vbhistory.Add(CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Url.ToString)
         End If
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(Me.combobox1.Text)
 
@@ -325,10 +324,8 @@ Partial Public Class Form1
         If e.KeyCode = Keys.Enter And Not e.Control Then
             CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url)
             Me.combobox1.Items.Add(combobox1.Text)
-            Dim a As String
             ' Navigate returns before the page loads, so history records the address navigated to.
-            a = url
-            My.Settings.vbhistory.Add(a)
+            My.Settings.vbhistory.Add(url)
             Picture.Image = Nothing
         ElseIf e.KeyCode = Keys.Enter And e.Control Then
             If Not combobox1.Text = "" Then
@@ -336,9 +333,7 @@ Partial Public Class Form1
                 combobox1.Text = url2
                 CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(url2)
                 Me.combobox1.Items.Add(url2)
-                Dim b As String
-                b = url2
-                My.Settings.vbhistory.Add(b)
+                My.Settings.vbhistory.Add(url2)
                 Picture.Image = Nothing
             End If
         End If
@@ -500,7 +495,6 @@ Partial Public Class Form1
         ' empty Catch, which leaves the icon cleared.
         Try
             Picture.Image = Nothing
-            Dim num As Integer = 0
 
             ' Url is Nothing on a tab that has not loaded a page, and ToString then throws into
             ' the Catch below.
