@@ -192,7 +192,7 @@ Public Class BrowserTests
         f.MenuToolbarToolStripMenuItem.PerformClick()
         Assert.False(f.MenuStrip1.Visible)
         ' WM_SYSKEYDOWN for the Alt key, previewed by the window before the address bar
-        Dim m As Message = Message.Create(f.combobox1.Handle, &H104, New IntPtr(&H12), IntPtr.Zero)
+        Dim m As Message = Message.Create(f.combobox1.Handle, &H104, New IntPtr(Keys.Menu), IntPtr.Zero)
         GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.combobox1, New Object() {m})
         Assert.True(f.MenuStrip1.Visible)
         Assert.True(f.MenuToolbarToolStripMenuItem.Checked And f.MenuToolbarToolStripMenuItem1.Checked)
